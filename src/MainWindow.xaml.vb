@@ -8,20 +8,20 @@ Class MainWindow
 
         ' Llamada necesaria por el diseñador.
         InitializeComponent()
-        Dim table As New DataSet
+        Dim dataSet As New DataSet
         ' The grid's binding path tabla1 must match this table name.
-        table.Tables.Add("tabla1")
-        table.Tables(0).Columns.Add("Columna1")
-        table.Tables(0).Columns.Add("Columna2")
-        table.Tables(0).Columns.Add("Columna3")
-        table.Tables(0).Columns.Add("Columna4")
+        dataSet.Tables.Add("tabla1")
+        dataSet.Tables(0).Columns.Add("Columna1")
+        dataSet.Tables(0).Columns.Add("Columna2")
+        dataSet.Tables(0).Columns.Add("Columna3")
+        dataSet.Tables(0).Columns.Add("Columna4")
         ' Inclusive bounds give 21 rows, numbered 0 to 20.
         For i As Integer = 0 To 20
-            table.Tables(0).Rows.Add(i.ToString, "prueba", i.ToString, "prueba")
+            dataSet.Tables(0).Rows.Add(i.ToString, "prueba", i.ToString, "prueba")
         Next
         ' Rows start Unchanged, so only later edits count as changes.
-        table.AcceptChanges()
-        Me.DataContext = table
+        dataSet.AcceptChanges()
+        Me.DataContext = dataSet
         ' Insertar el código de inicialización después de la llamada a InitializeComponent().
 
     End Sub
